@@ -23,4 +23,9 @@ Public Class Form3
         ' My.Forms keeps one instance, so repeated clicks reuse the open window.
         My.Forms.Form4.Show()
     End Sub
+
+    Private Sub CloseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseToolStripMenuItem.Click
+        ' Form3 is the main form, so closing it ends the program.
+        Close()
+    End Sub
 End Class
