@@ -1,21 +1,28 @@
 ' The five jobs, through the forms as the program joins them.
 Public Class JobTests
 
+    ' Does act once the message loop that the next call starts is up.
+    Private Shared Sub OnceLoopRuns(act As Action)
+        Dim timer As New Timer With {.Interval = 200}
+        AddHandler timer.Tick, Sub()
+                                   timer.Stop()
+                                   act()
+                               End Sub
+        timer.Start()
+    End Sub
+
     ' Runs the program's message loop; once it is up, hands the main window to look, then
     ' closes it with File > Close.
     Private Shared Function RunProgram(app As Dark_Fire_Browser.My.MyApplication, look As Func(Of Form3, String)) As String
         Dim seen As String = Nothing
-        Dim timer As New Timer With {.Interval = 200}
-        AddHandler timer.Tick, Sub()
-                                   timer.Stop()
-                                   Dim main As Form3 = app.ApplicationContext.MainForm
-                                   Try
-                                       seen = look(main)
-                                   Finally
-                                       main.CloseToolStripMenuItem.PerformClick()
-                                   End Try
-                               End Sub
-        timer.Start()
+        OnceLoopRuns(Sub()
+                         Dim main As Form3 = app.ApplicationContext.MainForm
+                         Try
+                             seen = look(main)
+                         Finally
+                             main.CloseToolStripMenuItem.PerformClick()
+                         End Try
+                     End Sub)
         app.Run(New String() {})
         Return seen
     End Function
@@ -39,13 +46,10 @@ Public Class JobTests
         Using f As New Form3()
             f.Show()
             Dim dialog As Form = Nothing
-            Dim timer As New Timer With {.Interval = 200}
-            AddHandler timer.Tick, Sub()
-                                       timer.Stop()
-                                       dialog = Application.OpenForms.Cast(Of Form).First(Function(open) open IsNot f)
-                                       dialog.Close()
-                                   End Sub
-            timer.Start()
+            OnceLoopRuns(Sub()
+                             dialog = Application.OpenForms.Cast(Of Form).First(Function(open) open IsNot f)
+                             dialog.Close()
+                         End Sub)
             f.SelectMusicToolStripMenuItem.PerformClick()
             Assert.NotNull(dialog)
             Assert.Empty(f.ListBox1.Items)
