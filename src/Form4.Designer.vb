@@ -32,7 +32,7 @@ Partial Class Form4
         '
         'PictureBox1
         '
-        Me.PictureBox1.Image = Global.Dark_Fire_Browser.My.Resources.Resources.l_a7db32fff461455b899fa9cd6d1e76af
+        Me.PictureBox1.Image = Global.Dark_Fire_Browser.My.Resources.Resources.AboutPicture
         Me.PictureBox1.Location = New System.Drawing.Point(3, 12)
         Me.PictureBox1.Name = "PictureBox1"
         Me.PictureBox1.Size = New System.Drawing.Size(97, 222)

@@ -41,9 +41,9 @@ Namespace My.Resources
             End Set
         End Property
 
-        Friend ReadOnly Property l_a7db32fff461455b899fa9cd6d1e76af() As System.Drawing.Bitmap
+        Friend ReadOnly Property AboutPicture() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("l_a7db32fff461455b899fa9cd6d1e76af", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("AboutPicture", resourceCulture)
                 Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
